@@ -278,7 +278,7 @@ Module Module1
         ' The buffer holds 255 characters and the API needs one for the terminator, so values
         ' longer than 254 characters come back cut to 254. A missing key or file yields an empty
         ' string because the default passed is empty.
-        sBuffer = New String(Chr$(0), 255)
+        sBuffer = New String(Chr(0), 255)
         ln = GetPrivateProfileString(AppName, KeyName, "", sBuffer, 255, PPFILE)
         GetPPString = Left$(sBuffer, ln)
     End Function

@@ -510,7 +510,7 @@ Public Class frmButtons
         SaveINISetting(inFile, inProfile, "RouteLabel", OARoute.Label)
         SaveINISetting(inFile, inProfile, "RoutePath", OARoute.Path)
         ' Math.Abs stores the magnitude, so a VB True of -1 is written as 1.
-        SaveINISetting(inFile, inProfile, "RouteCheck", Math.Abs(OARoute.chkFolder))
+        SaveINISetting(inFile, inProfile, "RouteCheck", Math.Abs(CInt(OARoute.chkFolder)))
 
         SaveINISetting(inFile, inProfile, "RouteBarcodeType", OARoute.BarcodeType)
 

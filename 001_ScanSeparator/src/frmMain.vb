@@ -64,19 +64,18 @@ Partial Public Class frmMain
 
     Private _fontID As String
     ''' <summary>
-    ''' These Singles read 0 until they are assigned. Floating-point arithmetic does not throw on a
-    ''' zero divisor, so an unset page size shows up as zero-size, Infinity or NaN results instead
-    ''' of an exception.
+    ''' A Letter page in millimetres, the unit AddQRCode sets before NewPage, and its text size in
+    ''' points.
     ''' </summary>
-    Private _pageWidth As Single
-    Private _pageHeight As Single
-    Private _textSize As Single
+    Private _pageWidth As Single = 215.9
+    Private _pageHeight As Single = 279.4
+    Private _textSize As Single = 12
 
     ''' <summary>
-    ''' The margins also read 0 until assigned, and the same floating-point rules apply to any sums
-    ''' or differences built from them.
+    ''' The left margin is in points, the unit AddQRCode draws its text in. The other margins read
+    ''' 0 until assigned; floating-point sums built from them do not throw.
     ''' </summary>
-    Private _leftMargin As Single
+    Private _leftMargin As Single = 20
     Private _rightMargin As Single
     Private _topMargin As Single
     Private _bottomMargin As Single
