@@ -40,7 +40,8 @@ Module Module1
 
     ''' <summary>
     ''' These are ANSI declarations. For a ByVal String in a Declare, VB copies the buffer back
-    ''' after the call, which is how GetPPString receives the value.
+    ''' after the call, which is how GetPPString receives the value. The key and value written go
+    ''' as plain strings, so that Nothing reaches the API as a null pointer under Mono too.
     ''' </summary>
     Public Declare Function GetPrivateProfileString Lib "kernel32" _
               Alias "GetPrivateProfileStringA" _
@@ -54,8 +55,8 @@ Module Module1
     Public Declare Function WritePrivateProfileString Lib "kernel32" _
         Alias "WritePrivateProfileStringA" _
         (ByVal lpApplicationName As String, _
-         ByVal lpKeyName As String, _
-         ByVal lpString As String, _
+         <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
+         <MarshalAs(UnmanagedType.LPStr)> ByVal lpString As String, _
          ByVal lplFileName As String) As Integer
 
     Public LanmeRixUserInfo As UserInfo

@@ -426,8 +426,8 @@ Namespace DevComponents.DotNetBar.Keyboard
     End Class
 
     ''' <summary>
-    ''' An on-screen keyboard. Its keys never take the focus: each one types, as SendKeys does,
-    ''' into the control that has the focus.
+    ''' An on-screen keyboard. Its keys never take the focus: each one types into the text box that
+    ''' has the focus on the keyboard's form.
     ''' </summary>
     Public Class KeyboardControl
         Inherits Control
@@ -443,13 +443,29 @@ Namespace DevComponents.DotNetBar.Keyboard
                 Next
             Next
             AddKey("Space", " ", 0, 160, 320)
-            AddKey("Back", "{BACKSPACE}", 322, 160, 90)
+            AddKey("Back", Nothing, 322, 160, 90)
         End Sub
 
-        Private Sub AddKey(ByVal face As String, ByVal keys As String, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer)
-            Dim key As New KeyButton With {.Text = face, .Tag = keys, .Bounds = New Rectangle(x, y, width, 38)}
-            AddHandler key.Click, Sub(sender, e) SendKeys.Send(CStr(CType(sender, Control).Tag))
+        Private Sub AddKey(ByVal face As String, ByVal text As String, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer)
+            Dim key As New KeyButton With {.Text = face, .Tag = text, .Bounds = New Rectangle(x, y, width, 38)}
+            AddHandler key.Click, AddressOf Key_Click
             Controls.Add(key)
+        End Sub
+
+        Private Sub Key_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Dim focused As Control = FindForm()
+            While TypeOf focused Is ContainerControl AndAlso CType(focused, ContainerControl).ActiveControl IsNot Nothing
+                focused = CType(focused, ContainerControl).ActiveControl
+            End While
+            Dim box As TextBoxBase = TryCast(focused, TextBoxBase)
+            If box Is Nothing Then Exit Sub
+            Dim text As String = CStr(CType(sender, Control).Tag)
+            If text Is Nothing Then
+                ' Back removes the selection, or else the character before the caret.
+                If box.SelectionLength = 0 AndAlso box.SelectionStart > 0 Then box.Select(box.SelectionStart - 1, 1)
+                text = ""
+            End If
+            box.SelectedText = text
         End Sub
 
         Private Class KeyButton

@@ -3,7 +3,7 @@
 ' callers cast mean:
 '   PdfOrigin                      0 bottom left, 1 top left
 '   PdfMeasurementUnit             0 point, 1 millimetre
-'   PdfStandardFont                3 Helvetica Bold
+'   PdfStandardFont                3 Helvetica Bold, drawn with DejaVu Sans Bold (fonts-dejavu-core)
 '   BarcodeQREncodingMode          0 Numeric, 1 AlphaNumeric, 2 Binary (Latin-1), 3 Kanji (not supported)
 '   BarcodeQRErrorCorrectionLevel  0 L, 1 M, 2 Q, 3 H
 ' DrawText(font, x, y, text) puts the text's baseline start at (x, y). DrawBarcodeQrCode(data,
@@ -109,7 +109,7 @@ Namespace GdPicture14
 
         Public Function DrawText(ByVal fontID As String, ByVal x As Single, ByVal y As Single, ByVal text As String) As GdPictureStatus
             If textSize <= 0 Then Return GdPictureStatus.InvalidParameter
-            Dim font As New XFont("Helvetica", textSize, fonts(CInt(fontID)))
+            Dim font As New XFont("DejaVu Sans", textSize, fonts(CInt(fontID)))
             gfx.DrawString(text, font, XBrushes.Black, ToPoints(x), PageY(y), XStringFormats.BaseLineLeft)
             Return GdPictureStatus.OK
         End Function

@@ -1,6 +1,7 @@
 ' Stand-in for O2S PDF4NET, which no registry serves: the types and members that this project
-' calls, handing on to PdfSharpCore for the PDF and to ZXing.Net for the bar patterns. Pages are
-' Letter size; the canvas works in points with the origin at the top left.
+' calls, handing on to PdfSharpCore for the PDF and to ZXing.Net for the bar patterns; Helvetica is
+' drawn with DejaVu Sans (fonts-dejavu-core). Pages are Letter size; the canvas works in points
+' with the origin at the top left.
 Imports System.IO
 Imports O2S.Components.PDF4NET.Graphics
 Imports O2S.Components.PDF4NET.PDFFile
@@ -146,7 +147,7 @@ Namespace O2S.Components.PDF4NET.Graphics
         End Sub
 
         Friend Function ToXFont() As XFont
-            Return New XFont("Helvetica", size, If(Bold, XFontStyle.Bold, XFontStyle.Regular))
+            Return New XFont("DejaVu Sans", size, If(Bold, XFontStyle.Bold, XFontStyle.Regular))
         End Function
     End Class
 
