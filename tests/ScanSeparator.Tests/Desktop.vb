@@ -121,8 +121,8 @@ Public MustInherit Class Desktop
         End Using
     End Function
 
-    Protected Shared Function PdfText(ByVal pdf As String) As String
-        Return Run("pdftotext", Quote(pdf) & " -")
+    Protected Shared Function PdfText(ByVal pdf As String, Optional ByVal page As Integer = 1) As String
+        Return Run("pdftotext", "-f " & page & " -l " & page & " " & Quote(pdf) & " -")
     End Function
 
     Private Shared Function PageImage(ByVal pdf As String) As String
