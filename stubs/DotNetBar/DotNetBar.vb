@@ -437,6 +437,7 @@ Namespace DevComponents.DotNetBar.Keyboard
         Public Property Renderer As FlatStyleRenderer
 
         Public Sub New()
+            ForeColor = SystemColors.ControlText
             For row As Integer = 0 To Rows.Length - 1
                 For column As Integer = 0 To Rows(row).Length - 1
                     AddKey(Rows(row)(column), Rows(row)(column), column * 46, row * 40, 44)
@@ -447,8 +448,12 @@ Namespace DevComponents.DotNetBar.Keyboard
         End Sub
 
         Private Sub AddKey(ByVal face As String, ByVal text As String, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer)
-            Dim key As New KeyButton With {.Text = face, .Tag = text, .Bounds = New Rectangle(x, y, width, 38)}
+            ' A label takes no focus, so the text box keeps it.
+            Dim key As New Label With {.Text = face, .Tag = text, .Bounds = New Rectangle(x, y, width, 38),
+                .BorderStyle = BorderStyle.FixedSingle, .TextAlign = ContentAlignment.MiddleCenter}
+            ' A quick second press comes as a double click.
             AddHandler key.Click, AddressOf Key_Click
+            AddHandler key.DoubleClick, AddressOf Key_Click
             Controls.Add(key)
         End Sub
 
@@ -467,13 +472,6 @@ Namespace DevComponents.DotNetBar.Keyboard
             End If
             box.SelectedText = text
         End Sub
-
-        Private Class KeyButton
-            Inherits Button
-            Public Sub New()
-                SetStyle(ControlStyles.Selectable, False)
-            End Sub
-        End Class
     End Class
 
 End Namespace
