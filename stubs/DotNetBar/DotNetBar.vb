@@ -150,6 +150,11 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property Style As New ItemStyle
         Public Property DisabledBackColor As Color
         Public Property TabItem As TabItem
+
+        Public Sub New()
+            ' Its text, and that of the lists on it, has a colour of its own, not its parent's.
+            ForeColor = SystemColors.ControlText
+        End Sub
     End Class
 
     ''' <summary>
@@ -384,8 +389,9 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Private Sub closeTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closeTimer.Tick
-            closeTimer.Stop()
+            ' While a modal box is up the Close is not carried out: the timer goes on until it is.
             Close()
+            If IsDisposed Then closeTimer.Stop()
         End Sub
     End Class
 

@@ -58,13 +58,13 @@ Public MustInherit Class Desktop
     End Sub
 
     ''' <summary>
-    ''' Runs action while a timer answers the windows it opens: each modal form of type T is
-    ''' handed to answer, and every message box is closed. Returns the message boxes' texts.
+    ''' Runs action while a timer answers the windows it opens after milliseconds: each modal form
+    ''' is handed to answer, and every message box is closed. Returns the message boxes' texts.
     ''' </summary>
-    Protected Shared Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
+    Protected Shared Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing, Optional ByVal milliseconds As Integer = 100) As List(Of String)
         Dim texts As New List(Of String)
         Dim answered As New HashSet(Of Form)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = milliseconds}
         AddHandler timer.Tick, Sub()
                                    For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If form.GetType().Name = "MessageBoxForm" Then

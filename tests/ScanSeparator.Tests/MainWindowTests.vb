@@ -88,6 +88,8 @@ Public Class MainWindowTests
                            main.tbItem.Text = value
                            main.btnAdd.PerformClick()
                        Next
+                       ' The list draws its items in its own text colour, not the Transparent of GroupButtons.
+                       Assert.Equal(SystemColors.ControlText, main.lbValues.ForeColor)
                        main.lbValues.SelectedItem = "B-200"
                        main.btnDelete.PerformClick()
                        main.Button1.PerformClick()
@@ -171,6 +173,8 @@ Public Class MainWindowTests
                        Mouse(main.BarcodeText1, "OnMouseEnter")
                        Assert.True(first.IsDisposed)
                        Assert.Contains("Please enter your index values here, in desired order", m_AlertOnLoad.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                       ' A message box still up at the time-out holds the close back until the next time-out.
+                       Answering(Sub() main.cmdCreate.PerformClick(), milliseconds:=8500)
                        Pump(8500)
                        Assert.True(m_AlertOnLoad.IsDisposed)
                    End Sub)
