@@ -129,7 +129,7 @@ Module ModuleComm
             serverFileName = BatchProps.HttpServer
 
             Dim sServerpath As String = ""
-            If BatchProps.indexSQLDBName.ToLower.Contains("sql") Then
+            If BatchProps.indexSQLDBName.ToLower.EndsWith("sql") Then
                 sServerpath = BatchProps.indexSQLDBName.Remove((BatchProps.indexSQLDBName.Length - 3), 3)
             Else
                 sServerpath = "imageramp"
@@ -150,6 +150,8 @@ Module ModuleComm
             fs = Nothing
             Dim sr As System.IO.Stream = myFTP.GetRequestStream()
             sr.Write(data, 0, data.Length)
+            sr.Close()
+            myFTP.GetResponse().Close()
 
             myFTP = Nothing
             result = "success"

@@ -808,6 +808,7 @@ PPP:
             If dlgFrm.ShowDialog = Windows.Forms.DialogResult.OK Then
                 myTextControl.Text = strKeyboardTemp
             End If
+            dlgFrm.Dispose()
         Catch ex As Exception
 
         End Try

@@ -94,11 +94,11 @@ Partial Public Class frmMain
                     Dim isformatted As Boolean = True
 
 
-                    ' Field 1 alone has the two wider length bands. Longer values get a larger bar
-                    ' width, from z / 52 up to z / 10, all in floating point. For example, 45
-                    ' characters give 0.87, 35 give 1.17, 25 give 1.25, 15 give 1.0 and 10 give
-                    ' 1.0.
-                    If z > 40 Then
+                    ' Every field uses these length bands, so that a long value still fits the
+                    ' page width. The bar width goes from z / 52 up to z / 10, all in floating
+                    ' point. For example, 45 characters give 0.87, 35 give 1.17, 25 give 1.25, 15
+                    ' give 1.0 and 10 give 1.0.
+                    If z > 38 Then
                         myBarcode.XDimension = z / 52
                     Else
                         If z > 30 Then
@@ -121,15 +121,19 @@ Partial Public Class frmMain
                 End If
             End If
 
-            ' Fields 2 to 8 only distinguish lengths over 12 (z / 15) and over 7 (z / 10). A 20
-            ' character value gets 1.33 here but would get 1.33 in field 1 too. A 25 character
-            ' value gets 1.67 here versus 1.25 in field 1.
+            ' Fields 2 to 8 use the same length bands as field 1.
             If Not IsNothing(LanmerixSeparator.BarcodeText2) Then
                 If LanmerixSeparator.BarcodeText2 <> "" And LanmerixSeparator.BarcodeText2.ToLower <> "none" Then
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(LanmerixSeparator.BarcodeText2)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -147,7 +151,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(LanmerixSeparator.BarcodeText3)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -165,7 +175,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(LanmerixSeparator.BarcodeText4)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -183,7 +199,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(LanmerixSeparator.BarcodeText5)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -201,7 +223,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(LanmerixSeparator.BarcodeText6)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -222,7 +250,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(Me.BarcodeText7.Text)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -242,7 +276,13 @@ Partial Public Class frmMain
                     PDFYTopbar = PDFYTopbar + 80
                     z = Len(Me.BarcodeText8.Text)
 
-                    If z > 12 Then
+                    If z > 38 Then
+                        myBarcode.XDimension = z / 52
+                    ElseIf z > 30 Then
+                        myBarcode.XDimension = z / 30
+                    ElseIf z > 22 Then
+                        myBarcode.XDimension = z / 20
+                    ElseIf z > 12 Then
                         myBarcode.XDimension = z / 15
                     Else
                         If z > 7 Then
@@ -273,11 +313,14 @@ Partial Public Class frmMain
             ' The second pass is needed because fields 2 and 3 are appended after the first pass
             ' and may carry characters not allowed in a file name.
             myFileLabel = ReplaceSpecialCharacters(myFileLabel)
-            doc.SaveToFile(myPath & "\" & myFileLabel & ".pdf")
-            ' The document is disposed only after saving, and the saved file is then opened with
-            ' the default PDF handler. If the file is still open in a viewer, the save throws and
-            ' lands in the Catch below.
-            doc.Dispose()
+            Try
+                doc.SaveToFile(myPath & "\" & myFileLabel & ".pdf")
+            Finally
+                ' The document is disposed after saving, and the saved file is then opened with
+                ' the default PDF handler. If the file is still open in a viewer, the save throws,
+                ' the document is still disposed, and the error lands in the Catch below.
+                doc.Dispose()
+            End Try
             System.Diagnostics.Process.Start(myPath & "\" & myFileLabel & ".pdf")
         Catch ex As Exception
             MsgBox("Warning, barcode creation error " & vbCrLf & "The file may already be open" & Err.Description)

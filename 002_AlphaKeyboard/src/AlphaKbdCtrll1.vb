@@ -236,7 +236,12 @@ Public Class AlphaKbdCtrll1
             RaiseEvent AlphaKeyPressed("{{}")
         ElseIf sender.text = "}" Then
             RaiseEvent AlphaKeyPressed("{}}")
-            ' handles tildas, right square brackets, etc...
+        ElseIf sender.text = "~" Then
+            RaiseEvent AlphaKeyPressed("{~}")
+        ElseIf sender.text = "[" Then
+            RaiseEvent AlphaKeyPressed("{[}")
+        ElseIf sender.text = "]" Then
+            RaiseEvent AlphaKeyPressed("{]}")
         Else
             ' Text is looked up at run time, so every sender wired to this handler must have a
             ' Text property.

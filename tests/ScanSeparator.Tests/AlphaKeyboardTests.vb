@@ -27,6 +27,6 @@ Public Class AlphaKeyboardTests
 
     <Fact>
     Public Sub SendKeysCharactersAreBracedAndAmpersandIsSentOnce()
-        OnUiThread(Sub() Assert.Equal({"{+}", "{(}", "&"}, Press("ButtonShift1", "ButtonX14", "ButtonShift1", "ButtonX38", "ButtonShift2", "ButtonX40")))
+        OnUiThread(Sub() Assert.Equal({"{+}", "{(}", "&", "{[}", "{]}"}, Press("ButtonShift1", "ButtonX14", "ButtonShift1", "ButtonX38", "ButtonShift2", "ButtonX40", "ButtonX8", "ButtonX7")))
     End Sub
 End Class

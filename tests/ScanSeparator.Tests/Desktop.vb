@@ -127,7 +127,7 @@ Public MustInherit Class Desktop
 
     Private Shared Function PageImage(ByVal pdf As String) As String
         Dim prefix As String = Path.Combine(WorkFolder, "page")
-        Run("pdftoppm", "-r 150 -png -singlefile " & Quote(pdf) & " " & Quote(prefix))
+        Run("pdftoppm", "-r 200 -png -singlefile " & Quote(pdf) & " " & Quote(prefix))
         Return prefix & ".png"
     End Function
 

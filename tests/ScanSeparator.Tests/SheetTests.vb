@@ -27,6 +27,13 @@ Public Class SheetTests
                        Dim sheet As String = Path.Combine(Folder, "coversheets", "ACME-INV 01-42.pdf")
                        Assert.Equal(Sorted({"ACME", "INV 01", "42"}), Sorted(ReadBarcodes(sheet)))
                        Assert.Contains("Scan Batch", PdfText(sheet))
+
+                       ' Long values get narrower bars, so their barcodes stay within the page.
+                       main.BarcodeText2.Text = "INVOICE NUMBER ABCDEFGHIJKLMNO"
+                       main.BarcodeText3.Text = "JOB REFERENCE ABCDEFGHIJKLMNOPQRSTUVWXY"
+                       Answering(Sub() main.cmdCreate.PerformClick())
+                       Assert.Equal(Sorted({"ACME", main.BarcodeText2.Text, main.BarcodeText3.Text}),
+                                    Sorted(ReadBarcodes(Path.Combine(Folder, "coversheets", "ACME-" & main.BarcodeText2.Text & "-" & main.BarcodeText3.Text & ".pdf"))))
                    End Sub)
     End Sub
 
