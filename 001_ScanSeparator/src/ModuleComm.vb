@@ -109,7 +109,7 @@ Module ModuleComm
         End Try
     End Function
 
-    Public Function FTP_UploadFile2(ByVal fileName As String) As String
+    Public Function FTP_UploadFile(ByVal fileName As String) As String
 
         Dim result As String = ""
         Dim sPath As String = ""

@@ -21,7 +21,7 @@ Public Class frmButtons
     ''' Escape and Alt+F4 end the whole application at once, without the profile save done by the
     ''' exit button.
     ''' </summary>
-    Private Sub frmSelection_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmButtons_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             Application.Exit()
@@ -44,7 +44,7 @@ Public Class frmButtons
     Dim UpX As Short
     Dim UpY As Short
 
-    Private Sub frmSelection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmButtons_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim inSelectedProfile As String
         strSelectedProfile = "<Default>"
         ' The profile name comes from the General section of the INI in the application folder; an
@@ -174,11 +174,11 @@ Public Class frmButtons
 
             Dim font1 As New PDFFont(FontFace.Helvetica, 16)
 
-            Dim StartXPoint As New PDFPoint
-            Dim StartYPoint As New PDFPoint
+            Dim start1 As New PDFPoint
+            Dim end1 As New PDFPoint
 
-            Dim EndXPoint As New PDFPoint
-            Dim EndYPoint As New PDFPoint
+            Dim start2 As New PDFPoint
+            Dim end2 As New PDFPoint
 
             Dim myPen As New PDFPen
             Dim myColor As New PDFColor
@@ -189,25 +189,25 @@ Public Class frmButtons
 
             ' Header layout in points: rules at y 42 and 72 spanning x 20 to 450, title at y 50
             ' between them, sheet title at y 90, first barcode at y 120.
-            StartXPoint.X = 20
-            StartXPoint.Y = 42
+            start1.X = 20
+            start1.Y = 42
 
-            StartYPoint.Y = StartXPoint.Y
-            StartYPoint.X = 450
+            end1.Y = start1.Y
+            end1.X = 450
 
-            page.Canvas.DrawLine(myPen, StartXPoint, StartYPoint)
+            page.Canvas.DrawLine(myPen, start1, end1)
 
 
             page.Canvas.DrawText("LanmeRix Separation Page", font, _
                                    Nothing, Brush, 20, 50)
 
-            EndXPoint.X = 20
-            EndXPoint.Y = 72
+            start2.X = 20
+            start2.Y = 72
 
-            EndYPoint.Y = EndXPoint.Y
-            EndYPoint.X = 450
+            end2.Y = start2.Y
+            end2.X = 450
 
-            page.Canvas.DrawLine(myPen, EndXPoint, EndYPoint)
+            page.Canvas.DrawLine(myPen, start2, end2)
 
             page.Canvas.DrawText(txtSepLabel.Text, font, Nothing, Brush, 30, 90)
 
@@ -298,11 +298,11 @@ Public Class frmButtons
 
         Dim font1 As New PDFFont(FontFace.Helvetica, 16)
 
-        Dim StartXPoint As New PDFPoint
-        Dim StartYPoint As New PDFPoint
+        Dim start1 As New PDFPoint
+        Dim end1 As New PDFPoint
 
-        Dim EndXPoint As New PDFPoint
-        Dim EndYPoint As New PDFPoint
+        Dim start2 As New PDFPoint
+        Dim end2 As New PDFPoint
 
         Dim myPen As New PDFPen
         Dim myColor As New PDFColor
@@ -311,25 +311,25 @@ Public Class frmButtons
         myPen.Width = 4
         myPen.Color = Brush.Color
 
-        StartXPoint.X = 20
-        StartXPoint.Y = 42
+        start1.X = 20
+        start1.Y = 42
 
-        StartYPoint.Y = StartXPoint.Y
-        StartYPoint.X = 450
+        end1.Y = start1.Y
+        end1.X = 450
 
-        page.Canvas.DrawLine(myPen, StartXPoint, StartYPoint)
+        page.Canvas.DrawLine(myPen, start1, end1)
 
 
         page.Canvas.DrawText("LanmeRix Email Cover Page", font, _
                                Nothing, Brush, 20, 50)
 
-        EndXPoint.X = 20
-        EndXPoint.Y = 72
+        start2.X = 20
+        start2.Y = 72
 
-        EndYPoint.Y = EndXPoint.Y
-        EndYPoint.X = 450
+        end2.Y = start2.Y
+        end2.X = 450
 
-        page.Canvas.DrawLine(myPen, EndXPoint, EndYPoint)
+        page.Canvas.DrawLine(myPen, start2, end2)
 
         Dim code128 As PDFCode128ABarcode = New PDFCode128ABarcode
 
@@ -467,7 +467,7 @@ Public Class frmButtons
     ''' Each pass overwrites the result, so the last address in the host's list is returned; an
     ''' empty list returns Nothing.
     ''' </summary>
-    Private Function GetIPADDress() As String
+    Private Function GetIPAddress() As String
         Dim obj_Dns As System.Net.IPHostEntry
         Dim Ipaddresses() As System.Net.IPAddress
         Dim ComputerName As String
@@ -477,7 +477,7 @@ Public Class frmButtons
 
         Ipaddresses = obj_Dns.AddressList
         For I = 0 To Ipaddresses.GetUpperBound(0)
-            GetIPADDress = Ipaddresses(I).ToString
+            GetIPAddress = Ipaddresses(I).ToString
         Next
     End Function
 
@@ -498,14 +498,14 @@ Public Class frmButtons
     End Sub
 
     ''' <summary>
-    ''' inProfile names the INI section. On Error sends any failing write to PPP, which returns
-    ''' False; keys written before the failure stay in the file, so a failed save can leave a
+    ''' inProfile names the INI section. On Error sends any failing write to ErrorHandler, which
+    ''' returns False; keys written before the failure stay in the file, so a failed save can leave a
     ''' partial profile. The key names below define the stored format.
     ''' </summary>
     Function SaveProfile(ByRef inProfile As String) As Boolean
         Dim inFile As String = My.Application.Info.DirectoryPath & "\LanmeRixSeparator.ini"
 
-        On Error GoTo PPP
+        On Error GoTo ErrorHandler
 
         SaveINISetting(inFile, inProfile, "RouteLabel", OARoute.Label)
         SaveINISetting(inFile, inProfile, "RoutePath", OARoute.Path)
@@ -530,7 +530,7 @@ Public Class frmButtons
         SaveINISetting(inFile, inProfile, "SepSheetBarcodeText5", LanmerixSeparator.BarcodeText5)
         SaveINISetting(inFile, inProfile, "SepSheetBarcodeText6", LanmerixSeparator.BarcodeText6)
         Return True
-PPP:
+ErrorHandler:
         Return False
     End Function
 
@@ -543,9 +543,9 @@ PPP:
         Try
             'Error capture added to handle user with no default email client assigned to the outlook client.
             Dim inString As String = "Enter your interests here"
-            Dim ii As Process = New Process
-            ii.StartInfo.FileName = "mailto:info@lanmerix.com?subject=ScanSeparator User Request&body=" & inString
-            ii.Start()
+            Dim myproc As Process = New Process
+            myproc.StartInfo.FileName = "mailto:info@lanmerix.com?subject=ScanSeparator User Request&body=" & inString
+            myproc.Start()
 
         Catch ex As Exception
             Me.Cursor = Cursors.Hand
@@ -678,11 +678,11 @@ PPP:
         font.Bold = True
         Dim font1 As New PDFFont(FontFace.Helvetica, 16)
 
-        Dim StartXPoint As New PDFPoint ' Scan Here for Start PDF417 Barcode...
-        Dim StartYPoint As New PDFPoint
+        Dim start1 As New PDFPoint ' Scan Here for Start PDF417 Barcode...
+        Dim end1 As New PDFPoint
 
-        Dim EndXPoint As New PDFPoint
-        Dim EndYPoint As New PDFPoint
+        Dim start2 As New PDFPoint
+        Dim end2 As New PDFPoint
 
         Dim myPen As New PDFPen
         Dim myColor As New PDFColor
@@ -691,21 +691,21 @@ PPP:
         myPen.Width = 4
         myPen.Color = Brush.Color
 
-        StartXPoint.X = 20
-        StartXPoint.Y = 42
+        start1.X = 20
+        start1.Y = 42
 
-        StartYPoint.Y = StartXPoint.Y
-        StartYPoint.X = 450
+        end1.Y = start1.Y
+        end1.X = 450
 
-        page.Canvas.DrawLine(myPen, StartXPoint, StartYPoint)
+        page.Canvas.DrawLine(myPen, start1, end1)
         page.Canvas.DrawText("LanmeRix Separation Page", font, Nothing, Brush, 20, 50)
 
-        EndXPoint.X = 20
-        EndXPoint.Y = 76
-        EndYPoint.Y = EndXPoint.Y
-        EndYPoint.X = 450
+        start2.X = 20
+        start2.Y = 76
+        end2.Y = start2.Y
+        end2.X = 450
 
-        page.Canvas.DrawLine(myPen, EndXPoint, EndYPoint)
+        page.Canvas.DrawLine(myPen, start2, end2)
 
         page.Canvas.DrawText(txtSepLabel.Text, font, Nothing, Brush, 30, 90)
 
@@ -819,12 +819,12 @@ PPP:
         Process.Start("http://www.eldador.com")
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl1.Click
+    Private Sub lbl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl1.Click
         Process.Start("http://www.eldador.com/indexanddatabases.html")
     End Sub
 
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         Process.Start("http://www.eldador.com/support.html")
 
     End Sub

@@ -32,26 +32,26 @@ Public Class frmKeyBoard
         txtReturn.SelectionStart = Len(txtReturn.Text)
     End Sub
 
-    Private Sub NumericKeypad1_BackspacePress() Handles AlphaKbdCtrll11.BackspacePress
+    Private Sub AlphaKbdCtrll11_BackspacePress() Handles AlphaKbdCtrll11.BackspacePress
         txtReturn.Focus()
         ' SendKeys types into whichever control has focus, so the text box is focused first. Keys
         ' land at the caret, not the end.
         SendKeys.Send("{BACKSPACE}")
     End Sub
 
-    Private Sub NumericKeypad1_PadPress(ByVal outkey As String) Handles AlphaKbdCtrll11.AlphaKeyPressed
+    Private Sub AlphaKbdCtrll11_AlphaKeyPressed(ByVal outkey As String) Handles AlphaKbdCtrll11.AlphaKeyPressed
         txtReturn.Focus()
         ' outkey is read as SendKeys syntax, so characters like + ^ % ~ and braces act as key
         ' codes, not literal text.
         SendKeys.Send(outkey)
     End Sub
 
-    Private Sub NumericKeypad1_LeftPress() Handles AlphaKbdCtrll11.LeftPress
+    Private Sub AlphaKbdCtrll11_LeftPress() Handles AlphaKbdCtrll11.LeftPress
         txtReturn.Focus()
         SendKeys.Send("{LEFT}")
     End Sub
 
-    Private Sub NumericKeypad1_RightPress() Handles AlphaKbdCtrll11.RightPress
+    Private Sub AlphaKbdCtrll11_RightPress() Handles AlphaKbdCtrll11.RightPress
         txtReturn.Focus()
         SendKeys.Send("{RIGHT}")
     End Sub

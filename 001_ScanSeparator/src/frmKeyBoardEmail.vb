@@ -1,11 +1,11 @@
 Public Class frmKeyBoardEmail
 
-    Private Sub frmKeyBoard_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmKeyBoardEmail_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.txtReturn.Focus()
     End Sub
 
 
-    Private Sub frmKeyBoard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmKeyBoardEmail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.txtReturn.Text = strKeyboardTemp
         Me.txtReturn.Focus()
     End Sub

@@ -7,7 +7,7 @@ Imports DevComponents.DotNetBar
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmSelection_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmMain_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape or Alt+F4 closes the whole application, not just this form.
         If e.KeyCode = Keys.Escape Then
             Application.Exit()
@@ -22,7 +22,7 @@ Partial Public Class frmMain
     ''' Order matters here: the profile is chosen before settings load, and the checkboxes are set
     ''' before the block that reads them to swap text boxes for combos.
     ''' </summary>
-    Private Sub frmSelection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim LicenseManager1 As New LicenseManager
         LicenseManager1.RegisterKEY("YOUR-GDPICTURE-LICENSE-KEY")
@@ -249,7 +249,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmButtons_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' These values are relative to the form's client area, not to the screen.
         DownX = e.X
         DownY = e.Y
