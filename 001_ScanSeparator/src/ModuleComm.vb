@@ -112,8 +112,6 @@ Module ModuleComm
     Public Function FTP_UploadFile(ByVal fileName As String) As String
 
         Dim result As String = ""
-        Dim sPath As String = ""
-        Dim sFile As String = ""
 
         Try
             Dim sFileName As String = ""

@@ -81,8 +81,6 @@ Public Class frmButtons
             BalloonTExt = inText
             m_AlertOnLoad = New AlertCustom
 
-            Dim rect As Rectangle = Screen.GetWorkingArea(inform)
-
             ' Aligns the alert's bottom with the form's bottom at its left edge. Example: Left
             ' 100, Bottom 600 and an alert 120 high place it at (100, 480).
             m_AlertOnLoad.Location = New Point(inform.Left, inform.Bottom - m_AlertOnLoad.Height)
@@ -172,8 +170,6 @@ Public Class frmButtons
             Dim font As New PDFFont(FontFace.Helvetica, 24)
             font.Bold = True
 
-            Dim font1 As New PDFFont(FontFace.Helvetica, 16)
-
             Dim start1 As New PDFPoint
             Dim end1 As New PDFPoint
 
@@ -181,7 +177,6 @@ Public Class frmButtons
             Dim end2 As New PDFPoint
 
             Dim myPen As New PDFPen
-            Dim myColor As New PDFColor
             Dim Brush As PDFBrush = New PDFBrush(New PDFColor(System.Drawing.Color.Blue))
 
             myPen.Width = 4
@@ -219,7 +214,6 @@ Public Class frmButtons
             End If
 
             Dim yLevel As Integer = 120
-            Dim iLen As Integer
 
             Try
                 If LanmerixSeparator.BarcodeText1 <> "" Then
@@ -227,7 +221,6 @@ Public Class frmButtons
                     ' encoding and the scanned value never keeps its case.
                     code128.Data = LanmerixSeparator.BarcodeText1.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
-                    iLen = Len(LanmerixSeparator.BarcodeText1)
 
                 End If
 
@@ -236,35 +229,30 @@ Public Class frmButtons
                     ' empty. Example: only values 2 and 4 set gives barcodes at y 200 and 280; all
                     ' six set gives 120 to 520 in steps of 80.
                     yLevel = yLevel + 80
-                    iLen = Len(LanmerixSeparator.BarcodeText2)
                     code128.Data = LanmerixSeparator.BarcodeText2.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
                 End If
 
                 If LanmerixSeparator.BarcodeText3 <> "" Then
                     yLevel = yLevel + 80
-                    iLen = Len(LanmerixSeparator.BarcodeText3)
                     code128.Data = LanmerixSeparator.BarcodeText3.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
                 End If
 
                 If LanmerixSeparator.BarcodeText4 <> "" Then
                     yLevel = yLevel + 80
-                    iLen = Len(LanmerixSeparator.BarcodeText4)
                     code128.Data = LanmerixSeparator.BarcodeText4.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
                 End If
 
                 If LanmerixSeparator.BarcodeText5 <> "" Then
                     yLevel = yLevel + 80
-                    iLen = Len(LanmerixSeparator.BarcodeText5)
                     code128.Data = LanmerixSeparator.BarcodeText5.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
                 End If
 
                 If LanmerixSeparator.BarcodeText6 <> "" Then
                     yLevel = yLevel + 80
-                    iLen = Len(LanmerixSeparator.BarcodeText6)
                     code128.Data = LanmerixSeparator.BarcodeText6.ToUpper
                     page.Canvas.DrawBarcode(code128, 20, yLevel)
                 End If
@@ -296,7 +284,6 @@ Public Class frmButtons
         Dim font As New PDFFont(FontFace.Helvetica, 24)
         font.Bold = True
 
-        Dim font1 As New PDFFont(FontFace.Helvetica, 16)
 
         Dim start1 As New PDFPoint
         Dim end1 As New PDFPoint
@@ -305,7 +292,6 @@ Public Class frmButtons
         Dim end2 As New PDFPoint
 
         Dim myPen As New PDFPen
-        Dim myColor As New PDFColor
         Dim Brush As PDFBrush = New PDFBrush(New PDFColor(System.Drawing.Color.Blue))
 
         myPen.Width = 4
@@ -337,7 +323,6 @@ Public Class frmButtons
         End If
 
         Dim yLevel As Integer = 120
-        Dim iLen As Integer
 
         Try
             If txtemailaddress.Text <> "" Then
@@ -346,7 +331,6 @@ Public Class frmButtons
                 page.Canvas.DrawBarcode(code128, 20, yLevel)
 
                 yLevel = yLevel + 80
-                iLen = Len(LanmerixSeparator.BarcodeText6)
                 code128.Data = txtemailaddress.Text.ToUpper
                 page.Canvas.DrawBarcode(code128, 20, yLevel)
             End If
@@ -685,7 +669,6 @@ ErrorHandler:
         Dim end2 As New PDFPoint
 
         Dim myPen As New PDFPen
-        Dim myColor As New PDFColor
         Dim Brush As PDFBrush = New PDFBrush(New PDFColor(System.Drawing.Color.Blue))
 
         myPen.Width = 4
@@ -709,7 +692,6 @@ ErrorHandler:
 
         page.Canvas.DrawText(txtSepLabel.Text, font, Nothing, Brush, 30, 90)
 
-        Dim yLevel As Integer = 100
         Try
             Dim txt As String
 
@@ -723,14 +705,6 @@ ErrorHandler:
             If LanmerixSeparator.BarcodeText4 <> "" Then txt = txt & "|" & LanmerixSeparator.BarcodeText4
             If LanmerixSeparator.BarcodeText5 <> "" Then txt = txt & "|" & LanmerixSeparator.BarcodeText5
             If LanmerixSeparator.BarcodeText6 <> "" Then txt = txt & "|" & LanmerixSeparator.BarcodeText6
-
-            'create a pdf417 barcode
-            Dim Code As PDF417Barcode = New PDF417Barcode
-
-            If txt <> "" Then
-                yLevel = yLevel + 80
-                Code.Data = txt.ToUpper
-            End If
 
             ' The readable copy of the joined data sits at y 135, between the sheet title at 90
             ' and the barcode at 160.

@@ -23,11 +23,9 @@ Partial Public Class frmMain
         Dim page As PDFPage = doc.AddPage
         Dim myFont As PDFFont = New PDFFont(FontFace.Helvetica, 24)
         myFont.Bold = True
-        Dim Lablefont As PDFFont = New PDFFont(FontFace.Helvetica, 24)
 
         Dim p1, p2, p3, p4 As PDFPoint
         Dim penX As PDFPen             'For barcode lines
-        Dim myColor As PDFColor = New PDFColor
         Dim brush As PDFBrush
 
         Dim YTopbar As Integer
@@ -91,7 +89,6 @@ Partial Public Class frmMain
                     ' Lower case text would not be encodable in this symbology.
                     myBarcode.Data = LanmerixSeparator.BarcodeText1.ToUpper
                     z = Len(LanmerixSeparator.BarcodeText1)
-                    Dim isformatted As Boolean = True
 
 
                     ' Every field uses these length bands, so that a long value still fits the
@@ -383,10 +380,8 @@ Partial Public Class frmMain
         Dim page As PDFPage = doc.AddPage
         Dim myFont As PDFFont = New PDFFont(FontFace.Helvetica, 24)
         myFont.Bold = True
-        Dim Lablefont As PDFFont = New PDFFont(FontFace.Helvetica, 16)
         Dim p1, p2, p3, p4 As PDFPoint
         Dim penX As PDFPen             'For barcode lines
-        Dim myColor As PDFColor = New PDFColor
         Dim brush As PDFBrush
 
         Dim YTopbar As Integer
@@ -418,7 +413,6 @@ Partial Public Class frmMain
         If LanmerixSeparator.ShowFooter Then
         End If
 
-        Dim z As Integer
         Dim PDFYTopbar As Integer = 120
 
         Try
@@ -429,7 +423,6 @@ Partial Public Class frmMain
                 page.Canvas.DrawBarcode(myBarcode, 20, PDFYTopbar)
 
                 PDFYTopbar = PDFYTopbar + 80
-                z = Len(LanmerixSeparator.BarcodeText6)
                 myBarcode.Data = txtemailaddress.Text.ToUpper
                 page.Canvas.DrawBarcode(myBarcode, 20, PDFYTopbar)
 

@@ -231,7 +231,6 @@ Partial Public Class frmMain
             BalloonTitle = InTitle
             BalloonTExt = inText
             m_AlertOnLoad = New AlertCustom
-            Dim rect As Rectangle = Screen.GetWorkingArea(inform)
             ' The alert's left edge lines up with the form's left edge. Its bottom lines up with
             ' the form's bottom, so a 100-pixel-high alert on a form ending at y=700 starts at
             ' y=600.

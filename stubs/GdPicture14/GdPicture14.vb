@@ -99,10 +99,6 @@ Namespace GdPicture14
             Return GdPictureStatus.OK
         End Function
 
-        Public Function GetPageHeight() As Single
-            Return CSng(page.Height.Point / ToPoints(1))
-        End Function
-
         Public Sub DrawLine(ByVal x1 As Single, ByVal y1 As Single, ByVal x2 As Single, ByVal y2 As Single)
             gfx.DrawLine(XPens.Black, ToPoints(x1), PageY(y1), ToPoints(x2), PageY(y2))
         End Sub
