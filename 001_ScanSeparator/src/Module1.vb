@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Drawing.Imaging
 Imports GdPicture14
-Imports System.drawing
+Imports System.Drawing
 Imports System.Windows.Forms
 Imports System.Runtime.InteropServices
 Imports DevComponents.DotNetBar
@@ -35,7 +35,7 @@ Module Module1
     Public nIndexLoop As Integer = 0
     Public PVProjectCache As New Hashtable
     Public BalloonTitle As String
-    Public BalloonTExt As String
+    Public BalloonText As String
     Public g_LaunchAppPath As String
 
     ''' <summary>

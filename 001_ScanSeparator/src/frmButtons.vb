@@ -78,7 +78,7 @@ Public Class frmButtons
         If Not m_AlertOnLoad Is Nothing Then m_AlertOnLoad.Close()
         Try
             BalloonTitle = InTitle
-            BalloonTExt = inText
+            BalloonText = inText
             m_AlertOnLoad = New AlertCustom
 
             ' Aligns the alert's bottom with the form's bottom at its left edge. Example: Left

@@ -475,8 +475,8 @@ Partial Public Class frmMain
             Me.BarcodeLabel1.Visible = True
             ' The field's checkbox decides whether the value is typed into the text box or picked
             ' from the combo box. Exactly one of the two is shown for a configured field.
-            Me.BarcodeText1.Visible = Not Chkfield1.Checked
-            Me.ComboBox1.Visible = Chkfield1.Checked
+            Me.BarcodeText1.Visible = Not chkField1.Checked
+            Me.ComboBox1.Visible = chkField1.Checked
             cmbFields.Items.Add(LanmerixSeparator.BarcodeLabel1)
 
         Else
@@ -519,8 +519,8 @@ Partial Public Class frmMain
             Me.BarcodeLabel4.Text = LanmerixSeparator.BarcodeLabel4
             Me.BarcodeText4.Text = LanmerixSeparator.BarcodeText4
             Me.BarcodeLabel4.Visible = True
-            Me.BarcodeText4.Visible = Not chkFIeld4.Checked
-            Me.ComboBox4.Visible = chkFIeld4.Checked
+            Me.BarcodeText4.Visible = Not chkField4.Checked
+            Me.ComboBox4.Visible = chkField4.Checked
 
             cmbFields.Items.Add(LanmerixSeparator.BarcodeLabel4)
         Else

@@ -70,9 +70,9 @@ Partial Class frmMain
         Me.Label15 = New System.Windows.Forms.Label()
         Me.chkField6 = New System.Windows.Forms.CheckBox()
         Me.chkField5 = New System.Windows.Forms.CheckBox()
-        Me.chkFIeld4 = New System.Windows.Forms.CheckBox()
+        Me.chkField4 = New System.Windows.Forms.CheckBox()
         Me.chkField3 = New System.Windows.Forms.CheckBox()
-        Me.Chkfield1 = New System.Windows.Forms.CheckBox()
+        Me.chkField1 = New System.Windows.Forms.CheckBox()
         Me.chkField2 = New System.Windows.Forms.CheckBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.chkShowFooter = New System.Windows.Forms.CheckBox()
@@ -816,9 +816,9 @@ Partial Class frmMain
         Me.TabControlPanel2.Controls.Add(Me.Label15)
         Me.TabControlPanel2.Controls.Add(Me.chkField6)
         Me.TabControlPanel2.Controls.Add(Me.chkField5)
-        Me.TabControlPanel2.Controls.Add(Me.chkFIeld4)
+        Me.TabControlPanel2.Controls.Add(Me.chkField4)
         Me.TabControlPanel2.Controls.Add(Me.chkField3)
-        Me.TabControlPanel2.Controls.Add(Me.Chkfield1)
+        Me.TabControlPanel2.Controls.Add(Me.chkField1)
         Me.TabControlPanel2.Controls.Add(Me.chkField2)
         Me.TabControlPanel2.Controls.Add(Me.Label1)
         Me.TabControlPanel2.Controls.Add(Me.chkShowFooter)
@@ -897,16 +897,16 @@ Partial Class frmMain
         Me.chkField5.TabIndex = 69
         Me.chkField5.UseVisualStyleBackColor = False
         '
-        'chkFIeld4
+        'chkField4
         '
-        Me.chkFIeld4.AutoSize = True
-        Me.chkFIeld4.BackColor = System.Drawing.Color.Transparent
-        Me.chkFIeld4.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.chkFIeld4.Location = New System.Drawing.Point(428, 163)
-        Me.chkFIeld4.Name = "chkFIeld4"
-        Me.chkFIeld4.Size = New System.Drawing.Size(15, 14)
-        Me.chkFIeld4.TabIndex = 68
-        Me.chkFIeld4.UseVisualStyleBackColor = False
+        Me.chkField4.AutoSize = True
+        Me.chkField4.BackColor = System.Drawing.Color.Transparent
+        Me.chkField4.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.chkField4.Location = New System.Drawing.Point(428, 163)
+        Me.chkField4.Name = "chkField4"
+        Me.chkField4.Size = New System.Drawing.Size(15, 14)
+        Me.chkField4.TabIndex = 68
+        Me.chkField4.UseVisualStyleBackColor = False
         '
         'chkField3
         '
@@ -919,16 +919,16 @@ Partial Class frmMain
         Me.chkField3.TabIndex = 67
         Me.chkField3.UseVisualStyleBackColor = False
         '
-        'Chkfield1
+        'chkField1
         '
-        Me.Chkfield1.AutoSize = True
-        Me.Chkfield1.BackColor = System.Drawing.Color.Transparent
-        Me.Chkfield1.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.Chkfield1.Location = New System.Drawing.Point(428, 68)
-        Me.Chkfield1.Name = "Chkfield1"
-        Me.Chkfield1.Size = New System.Drawing.Size(15, 14)
-        Me.Chkfield1.TabIndex = 66
-        Me.Chkfield1.UseVisualStyleBackColor = False
+        Me.chkField1.AutoSize = True
+        Me.chkField1.BackColor = System.Drawing.Color.Transparent
+        Me.chkField1.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.chkField1.Location = New System.Drawing.Point(428, 68)
+        Me.chkField1.Name = "chkField1"
+        Me.chkField1.Size = New System.Drawing.Size(15, 14)
+        Me.chkField1.TabIndex = 66
+        Me.chkField1.UseVisualStyleBackColor = False
         '
         'chkField2
         '

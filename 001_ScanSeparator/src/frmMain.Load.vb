@@ -51,7 +51,7 @@ Partial Public Class frmMain
 
         'check fields
         If LanmerixSeparator.Field1IsChecked Then
-            Chkfield1.Checked = True
+            chkField1.Checked = True
         End If
 
         If LanmerixSeparator.Field2IsChecked Then
@@ -63,7 +63,7 @@ Partial Public Class frmMain
         End If
 
         If LanmerixSeparator.Field4IsChecked Then
-            chkFIeld4.Checked = True
+            chkField4.Checked = True
         End If
 
         If LanmerixSeparator.Field5IsChecked Then
@@ -79,7 +79,7 @@ Partial Public Class frmMain
 
         ' A checked field is picked from its list. Its text box is cleared so no typed value is
         ' carried along with the picked one.
-        If Chkfield1.Checked Then
+        If chkField1.Checked Then
             Me.BarcodeText1.Text = ""
             Me.ComboBox1.Visible = True
         End If
@@ -91,7 +91,7 @@ Partial Public Class frmMain
             Me.BarcodeText3.Text = ""
             Me.ComboBox3.Visible = True
         End If
-        If chkFIeld4.Checked Then
+        If chkField4.Checked Then
             Me.BarcodeText4.Text = ""
             Me.ComboBox4.Visible = True
         End If
@@ -133,8 +133,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox1.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox1.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox1.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -147,8 +147,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox2.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox2.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox2.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -161,8 +161,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox3.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox3.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox3.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -175,8 +175,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox4.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox4.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox4.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -189,8 +189,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox5.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox5.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox5.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -203,8 +203,8 @@ Partial Public Class frmMain
 
                 Me.ComboBox6.Items.Clear()
 
-                For Each nodeee As XmlNode In mynodesList
-                    ComboBox6.Items.Add(nodeee.InnerText)
+                For Each node As XmlNode In mynodesList
+                    ComboBox6.Items.Add(node.InnerText)
                 Next
 
             End If
@@ -229,7 +229,7 @@ Partial Public Class frmMain
         Try
             ' The title and text are stored in shared fields before the alert is built.
             BalloonTitle = InTitle
-            BalloonTExt = inText
+            BalloonText = inText
             m_AlertOnLoad = New AlertCustom
             ' The alert's left edge lines up with the form's left edge. Its bottom lines up with
             ' the form's bottom, so a 100-pixel-high alert on a form ending at y=700 starts at

@@ -52,9 +52,9 @@ Partial Class frmMain
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents chkField6 As System.Windows.Forms.CheckBox
     Friend WithEvents chkField5 As System.Windows.Forms.CheckBox
-    Friend WithEvents chkFIeld4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkField4 As System.Windows.Forms.CheckBox
     Friend WithEvents chkField3 As System.Windows.Forms.CheckBox
-    Friend WithEvents Chkfield1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkField1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label15 As Label
     Friend WithEvents TabControlPanel5 As DevComponents.DotNetBar.TabControlPanel
 End Class

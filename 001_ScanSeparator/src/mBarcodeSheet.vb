@@ -6,7 +6,7 @@ Module mBarcodeSheet
         Dim BarcodeText As String
         Dim BarcodeSepText As String
         Dim txtEnhance As String
-        Dim txtREname As String
+        Dim txtRename As String
         Dim EmpNumber As String
         Dim EmpName As String
         Dim DocType As String
@@ -119,6 +119,6 @@ Module mBarcodeSheet
         End If
         BarcodeSheetSetting.BarcodeText = sText
         BarcodeSheetSetting.txtEnhance = s
-        BarcodeSheetSetting.txtREname = Str
+        BarcodeSheetSetting.txtRename = Str
     End Sub
 End Module
