@@ -284,7 +284,6 @@ Public Class frmButtons
         Dim font As New PDFFont(FontFace.Helvetica, 24)
         font.Bold = True
 
-
         Dim start1 As New PDFPoint
         Dim end1 As New PDFPoint
 
